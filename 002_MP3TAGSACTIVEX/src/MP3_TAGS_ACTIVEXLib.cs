@@ -20,6 +20,38 @@ namespace MP3_TAGS_ACTIVEX {
     }
 
     /// <summary>
+    /// The component's event interface. Its GUID is the one EventProvider.Init looks up; no
+    /// code raises or handles an event, so it declares none.
+    /// </summary>
+    [global::System.Runtime.InteropServices.InterfaceTypeAttribute(global::System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+    [global::System.Runtime.InteropServices.GuidAttribute("426F7280-4372-4998-9083-C1C768A55637")]
+    [global::System.Runtime.InteropServices.ComImport()]
+    public interface __cMP3Tags {
+    }
+
+    [global::System.Runtime.InteropServices.ComEventInterfaceAttribute(typeof(__cMP3Tags), typeof(__cMP3Tags_EventProvider))]
+    public interface __cMP3Tags_Event {
+    }
+
+    [global::System.Runtime.InteropServices.GuidAttribute("5A6FC625-4490-49E3-B4D5-8726DFC4BDB6")]
+    [global::System.Runtime.InteropServices.CoClassAttribute(typeof(cMP3TagsClass))]
+    [global::System.Runtime.InteropServices.ComImport()]
+    public interface cMP3Tags : _cMP3Tags {
+    }
+
+    [global::System.Runtime.InteropServices.GuidAttribute("251290F4-1A5C-4DEB-9331-066D6F844F5E")]
+    [global::System.Runtime.InteropServices.CoClassAttribute(typeof(cMP3ID3v1Class))]
+    [global::System.Runtime.InteropServices.ComImport()]
+    public interface cMP3ID3v1 : _cMP3ID3v1 {
+    }
+
+    [global::System.Runtime.InteropServices.GuidAttribute("4D003FE5-378D-44BF-BA39-C666E5BD9F55")]
+    [global::System.Runtime.InteropServices.CoClassAttribute(typeof(cMP3ID3v2Class))]
+    [global::System.Runtime.InteropServices.ComImport()]
+    public interface cMP3ID3v2 : _cMP3ID3v2 {
+    }
+
+    /// <summary>
     /// EventProvider implementation for COM connection points.
     /// </summary>
     internal sealed partial class __cMP3Tags_EventProvider : __cMP3Tags_Event, System.IDisposable {
@@ -63,6 +95,19 @@ namespace MP3_TAGS_ACTIVEX {
             // cleanup does not run twice.
             this.Finalize();
             System.GC.SuppressFinalize(this);
+        }
+
+        /// <summary>
+        /// Detaches every sink helper from the connection point by the cookie it was advised with.
+        /// A provider whose Init never ran has no sinks to detach.
+        /// </summary>
+        public void Finalize() {
+            if (this.m_aEventSinkHelpers == null) {
+                return;
+            }
+            foreach (__cMP3Tags_SinkHelper sink in this.m_aEventSinkHelpers) {
+                this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+            }
         }
     }
 
@@ -108,6 +153,12 @@ namespace MP3_TAGS_ACTIVEX {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [global::System.Runtime.InteropServices.DispIdAttribute(1610809345)]
         int DeInit();
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027072)]
+        cMP3ID3v1 cID3v1 { get; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027073)]
+        cMP3ID3v2 cID3v2 { get; }
     }
 
     [global::System.Runtime.InteropServices.GuidAttribute("4629CF92-83E3-420B-82EC-DC0B6B86B0E2")]
@@ -121,6 +172,35 @@ namespace MP3_TAGS_ACTIVEX {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [global::System.Runtime.InteropServices.DispIdAttribute(1610809354)]
         public virtual extern void Update();
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027072)]
+        public virtual extern string MP3File { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027073)]
+        public virtual extern byte Genre { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027075)]
+        public virtual extern string Artist { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027076)]
+        public virtual extern string Title { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027077)]
+        public virtual extern string Album { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027078)]
+        public virtual extern string Year { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027079)]
+        public virtual extern string Comment { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027074)]
+        [System.Runtime.CompilerServices.IndexerName("GenreName")]
+        public virtual extern string this[[global::System.Runtime.InteropServices.InAttribute()] byte Genre] {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
+            get;
+        }
     }
 
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
@@ -131,6 +211,35 @@ namespace MP3_TAGS_ACTIVEX {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [global::System.Runtime.InteropServices.DispIdAttribute(1610809354)]
         void Update();
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027072)]
+        string MP3File { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027073)]
+        byte Genre { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027075)]
+        string Artist { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027076)]
+        string Title { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027077)]
+        string Album { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027078)]
+        string Year { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027079)]
+        string Comment { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027074)]
+        [System.Runtime.CompilerServices.IndexerName("GenreName")]
+        string this[[global::System.Runtime.InteropServices.InAttribute()] byte Genre] {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
+            get;
+        }
     }
 
     [global::System.Runtime.InteropServices.GuidAttribute("DCC31A16-36B4-4845-97C8-301A17538A54")]
@@ -170,11 +279,13 @@ namespace MP3_TAGS_ACTIVEX {
         /// Genre is a single byte, so only codes 0 to 255 can be requested. Names for unknown codes
         /// come from the component.
         /// </summary>
-        [System.Runtime.CompilerServices.SpecialName]
-        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
         [global::System.Runtime.InteropServices.DispIdAttribute(1745027074)]
-        public virtual extern string get_GenreName([global::System.Runtime.InteropServices.InAttribute()] byte Genre);
+        [System.Runtime.CompilerServices.IndexerName("GenreName")]
+        public virtual extern string this[[global::System.Runtime.InteropServices.InAttribute()] byte Genre] {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
+            get;
+        }
         
         /// <summary>
         /// Update commits all frame and tag changes made through this object. Nothing is written
@@ -183,6 +294,48 @@ namespace MP3_TAGS_ACTIVEX {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [global::System.Runtime.InteropServices.DispIdAttribute(1610809374)]
         public virtual extern void Update();
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027072)]
+        public virtual extern string MP3File { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027073)]
+        public virtual extern byte Genre { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027075)]
+        public virtual extern string Artist { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027076)]
+        public virtual extern string Title { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027077)]
+        public virtual extern string Album { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027078)]
+        public virtual extern string Year { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027079)]
+        public virtual extern string Comment { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027080)]
+        public virtual extern string OtherGenreName { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027081)]
+        public virtual extern string Track { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027082)]
+        public virtual extern string OriginalArtist { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027083)]
+        public virtual extern string Composer { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027084)]
+        public virtual extern string Copyright { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027085)]
+        public virtual extern string EncodedBy { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027086)]
+        public virtual extern string LinkTo { get; set; }
     }
 
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
@@ -211,15 +364,59 @@ namespace MP3_TAGS_ACTIVEX {
         [global::System.Runtime.InteropServices.DispIdAttribute(1610809373)]
         void RemoveTag([global::System.Runtime.InteropServices.InAttribute()] [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string sFrame, [global::System.Runtime.InteropServices.InAttribute()] int tagIndex);
         
-        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.CompilerServices.SpecialName]
-        [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
         [global::System.Runtime.InteropServices.DispIdAttribute(1745027074)]
-        string get_GenreName([global::System.Runtime.InteropServices.InAttribute()] byte Genre);
+        [System.Runtime.CompilerServices.IndexerName("GenreName")]
+        string this[[global::System.Runtime.InteropServices.InAttribute()] byte Genre] {
+            [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
+            get;
+        }
         
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [global::System.Runtime.InteropServices.DispIdAttribute(1610809374)]
         void Update();
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027072)]
+        string MP3File { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027073)]
+        byte Genre { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027075)]
+        string Artist { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027076)]
+        string Title { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027077)]
+        string Album { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027078)]
+        string Year { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027079)]
+        string Comment { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027080)]
+        string OtherGenreName { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027081)]
+        string Track { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027082)]
+        string OriginalArtist { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027083)]
+        string Composer { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027084)]
+        string Copyright { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027085)]
+        string EncodedBy { get; set; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027086)]
+        string LinkTo { get; set; }
     }
 
     /// <summary>
@@ -257,5 +454,11 @@ namespace MP3_TAGS_ACTIVEX {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [global::System.Runtime.InteropServices.DispIdAttribute(1610809345)]
         public virtual extern int DeInit();
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027072)]
+        public virtual extern cMP3ID3v1 cID3v1 { get; }
+
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027073)]
+        public virtual extern cMP3ID3v2 cID3v2 { get; }
     }
 }
