@@ -185,6 +185,12 @@ Public Class Form1
 
 	End Sub
 
+    Private Sub cmdExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdExit.Click
+        'Closing the window releases the control in Form1_Closed
+        Me.Close()
+
+	End Sub
+
 	Class ValueDescriptionPair
         'Pairs a value with the description shown in the combo boxes
 		Public Value As Object

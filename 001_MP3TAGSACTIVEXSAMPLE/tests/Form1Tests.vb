@@ -180,4 +180,12 @@ Public Class Form1Tests
 		End Using
 	End Sub
 
+	<Fact>
+	Public Sub ExitClosesTheWindow()
+		Using form As Form1 = ShownForm()
+			form.cmdExit.PerformClick()
+			Assert.True(form.IsDisposed)
+		End Using
+	End Sub
+
 End Class
