@@ -167,11 +167,10 @@ Public Class Form1
     Private Sub cmdPick_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPick.Click
 
 		With OpenFileDialog1
-			.ShowDialog()
-			If Trim(.FileName) <> "" Then
+			If .ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso Trim(.FileName) <> "" Then
 				txtMp3File.Text = .FileName
 			Else
-				' An empty file name leaves the current fields untouched.
+				' A cancelled dialog or an empty file name leaves the current fields untouched.
 				Exit Sub
 			End If
 		End With

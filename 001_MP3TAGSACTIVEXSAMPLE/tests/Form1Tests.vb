@@ -112,6 +112,9 @@ Public Class Form1Tests
 			Pick(form, "", "Cancel")
 			Assert.Equal("typed.mp3", form.txtMp3File.Text)
 			Assert.Equal("typed", form.txtArtist.Text)
+			Pick(form, NewMp3(), "Cancel")
+			Assert.Equal("typed.mp3", form.txtMp3File.Text)
+			Assert.Equal("typed", form.txtArtist.Text)
 		End Using
 	End Sub
 
