@@ -67,12 +67,11 @@ namespace MP3_TAGS_ACTIVEX {
         /// </summary>
         private void Init() {
             System.Runtime.InteropServices.UCOMIConnectionPoint cp = null;
-            // The connection point is looked up by this interface identifier, so the bytes must
-            // match the event interface the component exposes. If they don't, FindConnectionPoint
-            // fails and no events can be attached.
-            System.Guid tmp = new System.Guid(new byte[] {128,114,111,66,114,67,152,73,144,131,193,199,104,165,86,55});
-            m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out cp);
-            this.m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(cp));
+            // The connection point is looked up by the identifier of the event interface the
+            // component exposes.
+            System.Guid eventInterfaceId = typeof(__cMP3Tags).GUID;
+            m_ConnectionPointContainer.FindConnectionPoint(ref eventInterfaceId, out cp);
+            this.m_ConnectionPoint = cp;
             // The sink list is created only after the connection point is found, so a failed
             // lookup leaves the provider without a list.
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
