@@ -110,7 +110,7 @@ namespace MP3_TAGS_ACTIVEX {
         }
     }
 
-    [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [global::System.Runtime.InteropServices.TypeLibTypeAttribute(global::System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | global::System.Runtime.InteropServices.TypeLibTypeFlags.FDual | global::System.Runtime.InteropServices.TypeLibTypeFlags.FNonExtensible | global::System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [global::System.Runtime.InteropServices.GuidAttribute("5A6FC625-4490-49E3-B4D5-8726DFC4BDB6")]
     [global::System.Runtime.InteropServices.ComImport()]
     public interface _cMP3Tags {
@@ -202,7 +202,7 @@ namespace MP3_TAGS_ACTIVEX {
         }
     }
 
-    [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [global::System.Runtime.InteropServices.TypeLibTypeAttribute(global::System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | global::System.Runtime.InteropServices.TypeLibTypeFlags.FDual | global::System.Runtime.InteropServices.TypeLibTypeFlags.FNonExtensible | global::System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [global::System.Runtime.InteropServices.GuidAttribute("251290F4-1A5C-4DEB-9331-066D6F844F5E")]
     [global::System.Runtime.InteropServices.ComImport()]
     public interface _cMP3ID3v1 {
@@ -337,7 +337,7 @@ namespace MP3_TAGS_ACTIVEX {
         public virtual extern string LinkTo { get; set; }
     }
 
-    [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [global::System.Runtime.InteropServices.TypeLibTypeAttribute(global::System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | global::System.Runtime.InteropServices.TypeLibTypeFlags.FDual | global::System.Runtime.InteropServices.TypeLibTypeFlags.FNonExtensible | global::System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [global::System.Runtime.InteropServices.GuidAttribute("4D003FE5-378D-44BF-BA39-C666E5BD9F55")]
     [global::System.Runtime.InteropServices.ComImport()]
     public interface _cMP3ID3v2 {
@@ -422,7 +422,7 @@ namespace MP3_TAGS_ACTIVEX {
     /// This is the creatable component class. ComSourceInterfaces ties it to the __cMP3Tags event
     /// interface, and the string is terminated by a double null as that attribute requires.
     /// </summary>
-    [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(32)))]
+    [global::System.Runtime.InteropServices.TypeLibTypeAttribute(global::System.Runtime.InteropServices.TypeLibTypeFlags.FControl)]
     [global::System.Runtime.InteropServices.GuidAttribute("51841840-7256-4BFF-B357-DA06F6A94407")]
     [global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("MP3_TAGS_ACTIVEX.__cMP3Tags\0\0")]
     [global::System.Runtime.InteropServices.ComImport()]
