@@ -1,5 +1,5 @@
-' The sample's jobs, run through Form1 as the program joins it: Form1, AxcMP3Tags and the
-' component's stand-in. Each test makes its own MP3 in a temp folder.
+' What the sample does, run through Form1, AxcMP3Tags and the component's stand-in as the
+' program joins them. Each test makes its own MP3 in a temp folder.
 Public Class Form1Tests
 
 	Private Shared Function NewMp3() As String

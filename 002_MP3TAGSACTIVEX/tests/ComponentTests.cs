@@ -1,5 +1,5 @@
-// The component's jobs, run through AxcMP3Tags as a program joins it. Each test makes its own MP3
-// in a temp folder.
+// What the component does, run through AxcMP3Tags as a program calls it. Each test makes its own
+// MP3 in a temp folder.
 using System.IO;
 using Xunit;
 
